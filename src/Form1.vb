@@ -192,7 +192,7 @@ End Sub
 Private Sub btnGenerate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGenerate.Click
 
 	' Génération des positions du Plan de Tables
-	If xStudent = 0 Then
+	If bNewMap Or xStudent = 0 Then
 		xStudent = trkStudents.Value
 		Dim i As Integer
 		For i = 1 To xStudent

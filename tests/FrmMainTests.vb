@@ -33,6 +33,12 @@ Public Class FrmMainTests
 			"Pos5=5,1,Micro Professeur,&HC5", "Pos6=6,-1,Aucune,&HC5"}, Section(lines, "[PROGRAM_SOURCES]"))
 		Assert.Equal({"[LAYOUT]", "[PROGRAM_SOURCES]", "[MODE]", "[SCREEN]", "[MSU]", "[MSU2]", "[MSU3]", "[MSU4]", "[VIDEO_SOURCES]"},
 			lines.Where(Function(l) l.StartsWith("[")))
+
+		' The automatic plan follows the slider from one generation to the next.
+		Find(Of TrackBar)(main, "trkStudents").Value = 20
+		layout = Section(Generate(main), "[LAYOUT]")
+		Assert.Equal("Items=20", layout(0))
+		Assert.Equal(21, layout.Length)
 	End Sub
 
 End Class

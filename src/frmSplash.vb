@@ -9,6 +9,7 @@ Public Class frmSplash
 		lblAbout.Click, _
 		picSanako.Click, _
 		picLogo.Click, _
+		picZallevel.Click, _
 		pnlAbout.Click
 		
 		Hide()

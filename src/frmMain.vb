@@ -95,7 +95,6 @@ Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Ha
 			' The major version is the part before the first dot, so "10.2" gives 10. Without
 			' a dot it stays 0, which means ASCII output.
 			iMajorVersion = Val(Microsoft.VisualBasic.Left(sSoftwareVersion, InStr(sSoftwareVersion, ".") - 1))
-		Else
 		End If
 	End If
 
@@ -212,7 +211,7 @@ Private Sub btnGenerate_Click(ByVal sender As System.Object, ByVal e As System.E
 	If chkNone.Checked Then src += 1
 	If chkStudent.Checked Then src += 1
 	If chkTeacher.Checked Then src += 1
-	If chkTeacherPC.Checked Then src = src + 1
+	If chkTeacherPC.Checked Then src += 1
 
 	' Définition du nom de fichier (Common Documents + "\Sanako\Lab100\lab100.ecf")
 	Dim sFile As String = Path.Combine(CStr(My.Computer.Registry.GetValue _
@@ -393,8 +392,6 @@ Private Sub btnStudent_Click(ByVal sender As System.Object, ByVal e As System.Ev
 		bNewMap = False
 		xStudent = 0
 		trkStudents.Value = 0
-	Else
-
 	End If
 
 	xPos = CType(CType(sender, Button).Tag, Integer)
